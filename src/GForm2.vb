@@ -36,6 +36,92 @@ Partial Public Class GForm2
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.WizardControl1 = New DevExpress.XtraWizard.WizardControl()
+        Me.WelcomeWizardPage = New DevExpress.XtraWizard.WelcomeWizardPage()
+        Me.PictureEdit1 = New DevExpress.XtraEditors.PictureEdit()
+        Me.LabelVersion1 = New DevExpress.XtraEditors.LabelControl()
+        Me.WizardPage1 = New DevExpress.XtraWizard.WizardPage()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelFSXPath = New DevExpress.XtraEditors.LabelControl()
+        Me.ButtonFSXPath = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelVersion2 = New DevExpress.XtraEditors.LabelControl()
+        Me.WizardPage2 = New DevExpress.XtraWizard.WizardPage()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.ButtonMakeRwys = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelFSUIPCVersion = New DevExpress.XtraEditors.LabelControl()
+        Me.ButtonFSUIPCInstall = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelVersion3 = New DevExpress.XtraEditors.LabelControl()
+        Me.WizardPage3 = New DevExpress.XtraWizard.WizardPage()
+        Me.ButtonBuildDatabase = New DevExpress.XtraEditors.SimpleButton()
+        Me.ListBox2 = New System.Windows.Forms.ListBox()
+        Me.PictureEdit2 = New DevExpress.XtraEditors.PictureEdit()
+        Me.LabelVersion4 = New DevExpress.XtraEditors.LabelControl()
+        Me.WizardPage5 = New DevExpress.XtraWizard.WizardPage()
+        Me.LabelAirplanesfound = New DevExpress.XtraEditors.LabelControl()
+        Me.ButtonPrepareAirplanes = New DevExpress.XtraEditors.SimpleButton()
+        Me.ButtonRevertAirplanes = New DevExpress.XtraEditors.SimpleButton()
+        Me.LabelAirplanesProblems = New DevExpress.XtraEditors.LabelControl()
+        Me.ListBoxAirplanesProblems = New System.Windows.Forms.ListBox()
+        Me.LabelVersion5 = New DevExpress.XtraEditors.LabelControl()
+        Me.CompletionWizardPage1 = New DevExpress.XtraWizard.CompletionWizardPage()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl11 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelVersion6 = New DevExpress.XtraEditors.LabelControl()
+        Me.WizardControl1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'WizardControl1
+        '
+        Me.WizardControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.WelcomeWizardPage, Me.WizardPage1, Me.WizardPage2, Me.WizardPage3, Me.WizardPage5, Me.CompletionWizardPage1})
+        Me.WizardControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'WelcomeWizardPage
+        '
+        Me.WelcomeWizardPage.Controls.AddRange(New System.Windows.Forms.Control() {Me.PictureEdit1, Me.LabelVersion1})
+        '
+        'WizardPage1
+        '
+        Me.WizardPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelControl1, Me.LabelFSXPath, Me.ButtonFSXPath, Me.LabelVersion2})
+        Me.ButtonFSXPath.Text = "FSX path"
+        '
+        'WizardPage2
+        '
+        Me.WizardPage2.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelControl2, Me.ButtonMakeRwys, Me.LabelControl3, Me.LabelFSUIPCVersion, Me.ButtonFSUIPCInstall, Me.LabelVersion3})
+        Me.ButtonMakeRwys.Text = "Make runways"
+        Me.ButtonFSUIPCInstall.Text = "Install FSUIPC"
+        '
+        'WizardPage3
+        '
+        Me.WizardPage3.Controls.AddRange(New System.Windows.Forms.Control() {Me.ButtonBuildDatabase, Me.ListBox2, Me.PictureEdit2, Me.LabelVersion4})
+        Me.ButtonBuildDatabase.Text = "Build database"
+        '
+        'WizardPage5
+        '
+        Me.WizardPage5.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelAirplanesfound, Me.ButtonPrepareAirplanes, Me.ButtonRevertAirplanes, Me.LabelAirplanesProblems, Me.ListBoxAirplanesProblems, Me.LabelVersion5})
+        Me.ButtonPrepareAirplanes.Text = "Prepare airplanes"
+        Me.ButtonRevertAirplanes.Text = "Revert airplanes"
+        '
+        'CompletionWizardPage1
+        '
+        Me.CompletionWizardPage1.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelControl7, Me.LabelControl8, Me.LabelControl9, Me.LabelControl10, Me.LabelControl11, Me.LabelVersion6})
+        '
+        'GForm2
+        '
+        Me.ClientSize = New System.Drawing.Size(520, Me.intWizardPanelHeight)
+        Me.Controls.Add(Me.WizardControl1)
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.WizardControl1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
     Friend WithEvents WizardControl1 As DevExpress.XtraWizard.WizardControl
     Friend WithEvents WelcomeWizardPage As DevExpress.XtraWizard.WelcomeWizardPage
     Friend WithEvents WizardPage1 As DevExpress.XtraWizard.WizardPage
